@@ -38,6 +38,7 @@ Public Class frmSync
             ' This runs after copying, so the destination is compared against a source that is
             ' already mirrored.
             DelDes(Des)
+            DelFile(Des)
             CopiedFiles.Items.Add("Done!")
         Catch ex As Exception
             MsgBox("Synchronize failed!!!")
