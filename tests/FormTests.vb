@@ -50,6 +50,7 @@ Public Class FormTests
         Dim Home As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
         For Each Pair In {({"SourceBrowse", "SourceBox"}), ({"DesBrowse", "DesBox"})}
             Find(Pair(1)).Text = ""
+            Dim Prompt As String = Nothing
             ' The dialog is modal: this timer ticks inside its loop, picks the home folder and clicks OK.
             Dim Picker As New Timer With {.Interval = 100}
             AddHandler Picker.Tick,
@@ -58,7 +59,7 @@ Public Class FormTests
                     If Dialog Is Nothing Then Exit Sub
                     Picker.Stop()
                     Dim Controls = Dialog.Controls.Cast(Of Control)
-                    Assert.Contains(Controls, Function(Item) Item.Text = "Choose a folder:")
+                    Prompt = Controls.OfType(Of Label).First().Text
                     Dim Tree = Controls.OfType(Of TreeView).Single()
                     Tree.SelectedNode = Tree.Nodes(0).Nodes.Cast(Of TreeNode).Single(Function(Node) Node.Text = "Personal")
                     Controls.OfType(Of Button).Single(Function(Item) Item.Text = "OK").PerformClick()
@@ -66,6 +67,7 @@ Public Class FormTests
             Picker.Start()
             CType(Find(Pair(0)), Button).PerformClick()
             Picker.Dispose()
+            Assert.Equal("Choose a folder:", Prompt)
             Assert.Equal(Home, Find(Pair(1)).Text)
         Next
     End Sub
@@ -73,13 +75,13 @@ Public Class FormTests
     <Fact>
     Public Sub StartMirrorsTheSourceAndListsEachCopiedFile()
         Dim Top = Write("src/top.txt", "top")
-        Dim Sub1 = Write("src/sub/a.txt", "a")
+        Dim Nested = Write("src/sub/a.txt", "a")
         Directory.CreateDirectory(Path.Combine(Root, "src/empty"))
         Write("des/stale.txt", "stale")
         Write("des/sub/stale2.txt", "stale")
         Write("des/old/deeper/z.txt", "z")
 
-        Assert.Equal({Sub1, Top, "Done!"}, Synchronize())
+        Assert.Equal({Nested, Top, "Done!"}, Synchronize())
 
         Dim Des As String = Path.Combine(Root, "des")
         Assert.Equal({"empty", "sub"}, Directory.GetDirectories(Des).Select(Function(Dir) Path.GetFileName(Dir)).OrderBy(Function(Name) Name))
