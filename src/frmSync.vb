@@ -20,19 +20,20 @@ Public Class frmSync
             Exit Sub
         End If
         Try
-            ' Both roots lose their trailing backslash, so cutting a root's length off a child
-            ' path leaves a part that starts with "\". For example, "C:\A\sub" minus 4 characters
-            ' gives "\sub", which joins as "D:\B\sub".
-            If SourceBox.Text.EndsWith("\") = True Then
+            ' Both folders lose their trailing backslash, except a drive root such as "C:\", which keeps
+            ' it so that it still names the root. The lengths leave such a separator out, so cutting a
+            ' folder's length off a child path leaves a part that starts with "\". For example,
+            ' "C:\A\sub" minus 4 characters gives "\sub", which joins as "D:\B\sub".
+            If SourceBox.Text.EndsWith("\") = True And SourceBox.Text <> System.IO.Path.GetPathRoot(SourceBox.Text) Then
                 SourceBox.Text = SourceBox.Text.TrimEnd("\"c)
             End If
-            If DesBox.Text.EndsWith("\") = True Then
+            If DesBox.Text.EndsWith("\") = True And DesBox.Text <> System.IO.Path.GetPathRoot(DesBox.Text) Then
                 DesBox.Text = DesBox.Text.TrimEnd("\"c)
             End If
             Source = SourceBox.Text
-            SourceLen = Source.Length
+            SourceLen = Source.TrimEnd(System.IO.Path.DirectorySeparatorChar).Length
             Des = DesBox.Text
-            Deslen = Des.Length
+            Deslen = Des.TrimEnd(System.IO.Path.DirectorySeparatorChar).Length
             CopiedFiles.Items.Clear()
             DirSync(Source)
             ' This runs after copying, so the destination is compared against a source that is
@@ -80,7 +81,7 @@ Public Class frmSync
                 End If
             Next
         Catch ex As Exception
-            MsgBox("Synchronize failed!!!")
+            Throw
         End Try
     End Function
 

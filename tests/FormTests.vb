@@ -30,9 +30,10 @@ Public Class FormTests
         Return FullName
     End Function
 
-    ' Puts src and des into the two boxes, clicks Start Synchronize and returns what Activity lists.
-    Private Function Synchronize() As String()
-        Find("SourceBox").Text = Path.Combine(Root, "src")
+    ' Puts src, with Ending after it, and des into the two boxes, clicks Start Synchronize and
+    ' returns what Activity lists.
+    Private Function Synchronize(Optional ByVal Ending As String = "") As String()
+        Find("SourceBox").Text = Path.Combine(Root, "src") & Ending
         Find("DesBox").Text = Path.Combine(Root, "des")
         CType(Find("Start"), Button).PerformClick()
         Return CType(Find("CopiedFiles"), ListBox).Items.Cast(Of String).ToArray()
@@ -87,6 +88,11 @@ Public Class FormTests
         Assert.Equal({"empty", "sub"}, Directory.GetDirectories(Des).Select(Function(Dir) Path.GetFileName(Dir)).OrderBy(Function(Name) Name))
         Assert.Equal({"sub/a.txt", "top.txt"}, Directory.GetFiles(Des, "*", SearchOption.AllDirectories).Select(Function(Name) Name.Substring(Des.Length + 1)).OrderBy(Function(Name) Name))
         Assert.Equal("a", File.ReadAllText(Path.Combine(Des, "sub/a.txt")))
+
+        ' A source that keeps its trailing separator, as a root such as "/" does, still mirrors into des.
+        Write("src/sub/b.txt", "b")
+        Assert.Equal("Done!", Synchronize(Path.DirectorySeparatorChar).Last())
+        Assert.Equal("b", File.ReadAllText(Path.Combine(Des, "sub/b.txt")))
     End Sub
 
     <Fact>
