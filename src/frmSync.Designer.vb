@@ -22,7 +22,7 @@ Partial Class frmSync
     Friend WithEvents CopiedFiles As System.Windows.Forms.ListBox
     Friend WithEvents OpenFileDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SourceLabel As System.Windows.Forms.Label
-    Friend WithEvents DesLable As System.Windows.Forms.Label
+    Friend WithEvents DesLabel As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
@@ -50,7 +50,7 @@ Partial Class frmSync
         Me.CopiedFiles = New System.Windows.Forms.ListBox
         Me.OpenFileDialog = New System.Windows.Forms.OpenFileDialog
         Me.SourceLabel = New System.Windows.Forms.Label
-        Me.DesLable = New System.Windows.Forms.Label
+        Me.DesLabel = New System.Windows.Forms.Label
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
@@ -134,14 +134,14 @@ Partial Class frmSync
         Me.SourceLabel.TabIndex = 8
         Me.SourceLabel.Text = "Source Folder"
         '
-        'DesLable
+        'DesLabel
         '
-        Me.DesLable.AutoSize = True
-        Me.DesLable.Location = New System.Drawing.Point(15, 25)
-        Me.DesLable.Name = "DesLable"
-        Me.DesLable.Size = New System.Drawing.Size(92, 13)
-        Me.DesLable.TabIndex = 9
-        Me.DesLable.Text = "Destination Folder"
+        Me.DesLabel.AutoSize = True
+        Me.DesLabel.Location = New System.Drawing.Point(15, 25)
+        Me.DesLabel.Name = "DesLabel"
+        Me.DesLabel.Size = New System.Drawing.Size(92, 13)
+        Me.DesLabel.TabIndex = 9
+        Me.DesLabel.Text = "Destination Folder"
         '
         'GroupBox1
         '
@@ -157,7 +157,7 @@ Partial Class frmSync
         'GroupBox2
         '
         Me.GroupBox2.Controls.Add(Me.DesBox)
-        Me.GroupBox2.Controls.Add(Me.DesLable)
+        Me.GroupBox2.Controls.Add(Me.DesLabel)
         Me.GroupBox2.Controls.Add(Me.DesBrowse)
         Me.GroupBox2.Location = New System.Drawing.Point(7, 144)
         Me.GroupBox2.Name = "GroupBox2"

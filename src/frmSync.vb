@@ -6,7 +6,7 @@ Public Class frmSync
     Public Source As String
     Public SourceLen As Integer
     Public Des As String
-    Public Deslen As Integer
+    Public DesLen As Integer
 
     Private Sub Start_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Start.Click
         If SourceBox.Text = "" Then
@@ -33,7 +33,7 @@ Public Class frmSync
             Source = SourceBox.Text
             SourceLen = Source.TrimEnd(System.IO.Path.DirectorySeparatorChar).Length
             Des = DesBox.Text
-            Deslen = Des.TrimEnd(System.IO.Path.DirectorySeparatorChar).Length
+            DesLen = Des.TrimEnd(System.IO.Path.DirectorySeparatorChar).Length
             CopiedFiles.Items.Clear()
             DirSync(Source)
             ' This runs after copying, so the destination is compared against a source that is
@@ -53,7 +53,7 @@ Public Class frmSync
             Dim Newdir As String
             For Each Newdir In Newdirlist
                 If Newdir > " " Then
-                    Newdir = Newdir.Remove(0, Deslen)
+                    Newdir = Newdir.Remove(0, DesLen)
                     If System.IO.Directory.Exists(Source & Newdir) = False Then
                         DelDes(Des & Newdir)
                         ' Subfolders are emptied first, because Directory.Delete without the
@@ -74,7 +74,7 @@ Public Class frmSync
             Dim Filelist As Array = System.IO.Directory.GetFiles(DelDir)
             Dim File As String
             For Each File In Filelist
-                If System.IO.File.Exists(Source & File.Remove(0, Deslen)) = False Then
+                If System.IO.File.Exists(Source & File.Remove(0, DesLen)) = False Then
                     ' File.Delete throws on read-only files, so the attributes are cleared first.
                     System.IO.File.SetAttributes(File, IO.FileAttributes.Normal)
                     System.IO.File.Delete(File)
