@@ -140,7 +140,7 @@ Public Class frmSync
         DesBox.Text = BrowseForFolder(Me.Handle.ToInt32, "Choose a folder:", modBrowseForFolder.BrowseForFolderFlags.BIF_RETURNONLYFSDIRS)
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSync_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 End Class
