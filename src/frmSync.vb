@@ -70,19 +70,15 @@ Public Class frmSync
     End Function
 
     Private Function DelFile(ByVal DelDir As String)
-        Try
-            Dim Filelist As Array = System.IO.Directory.GetFiles(DelDir)
-            Dim File As String
-            For Each File In Filelist
-                If System.IO.File.Exists(Source & File.Remove(0, DesLen)) = False Then
-                    ' File.Delete throws on read-only files, so the attributes are cleared first.
-                    System.IO.File.SetAttributes(File, IO.FileAttributes.Normal)
-                    System.IO.File.Delete(File)
-                End If
-            Next
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim Filelist As Array = System.IO.Directory.GetFiles(DelDir)
+        Dim File As String
+        For Each File In Filelist
+            If System.IO.File.Exists(Source & File.Remove(0, DesLen)) = False Then
+                ' File.Delete throws on read-only files, so the attributes are cleared first.
+                System.IO.File.SetAttributes(File, IO.FileAttributes.Normal)
+                System.IO.File.Delete(File)
+            End If
+        Next
     End Function
 
     Private Function DirSync(ByVal SyncSource As String)
